@@ -2,8 +2,7 @@ Public Class EditClass
 
     ''' <summary>
     ''' Both values are only ever set by the TextChanged handlers, including when the form loads. A
-    ''' failed parse keeps the previous value, and saving reads these instead of re-parsing the
-    ''' boxes.
+    ''' failed parse keeps the previous value, so saving refuses while either box shows an error.
     ''' </summary>
     Dim StartHour As Integer, StartMinute As Integer
 
@@ -277,7 +276,6 @@ Public Class EditClass
 
     Private Sub SaveClassCloseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveClassCloseButton.Click
 
-        Dim k As Integer
         Dim blnValid As Boolean = True
 
         ' Make sure required values are entered
@@ -302,6 +300,11 @@ Public Class EditClass
 
         If MinuteTextBox.Text = "" Then
             EditClassEntryError.SetError(MinuteTextBox, "Required input information missing.")
+            Return
+        End If
+
+        ' A non-numeric or out-of-range hour or minute keeps its error from TextChanged until mended
+        If EditClassEntryError.GetError(HourTextBox) <> "" Or EditClassEntryError.GetError(MinuteTextBox) <> "" Then
             Return
         End If
 
@@ -411,19 +414,7 @@ Public Class EditClass
         End Select
 
         ' Fix the ClassDetails variable
-        For k = 0 To TotalClasses - 1
-
-            If k = 0 Then ClassDetails = ClassTitle(k) Else ClassDetails = ClassDetails & Chr(13) & ClassTitle(k)
-            ClassDetails = ClassDetails & vbTab & ClassDayMon(k)
-            ClassDetails = ClassDetails & vbTab & ClassDayTue(k)
-            ClassDetails = ClassDetails & vbTab & ClassDayWed(k)
-            ClassDetails = ClassDetails & vbTab & ClassDayThu(k)
-            ClassDetails = ClassDetails & vbTab & ClassDayFri(k)
-            ClassDetails = ClassDetails & vbTab & ClassDaySat(k)
-            ClassDetails = ClassDetails & vbTab & ClassDaySun(k)
-            ClassDetails = ClassDetails & vbTab & ClassTime(k)
-
-        Next
+        WriteClassDetails()
 
         ' Write the changes to settings and go back to main form
         My.Settings.ClassDetails = ClassDetails
