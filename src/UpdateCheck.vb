@@ -70,7 +70,7 @@ Public Class UpdateCheck
             MsgBox("Class Alert is unable to connect to galdavel.com.  This could be because:  1) your firewall is not allowing the file ""HOB Tools.exe"" to access the Internet, 2) galdavel.com is temporarily unavailable, or 3) your computer is not connected to the Internet.  Check your Internet connection and any firewall and try again or try again in a few hours.", vbCritical, "Class Alert")
             UpdateInformation.ForeColor = Color.DarkRed
             UpdateInformation.Text = "Class Alert failed to check for an update."
-            ' OK stays disabled on this path, so the window is closed from its title bar.
+            OKButton.Enabled = True
             Exit Sub
         End Try
 
