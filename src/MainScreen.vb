@@ -41,6 +41,12 @@ Public Class MainScreen
         ClassDetails = My.Settings.ClassDetails
         ReadClassDetails()
 
+        ' Mono saves a setting that still holds its default as an empty value, which then loads as ""
+        ' (SoundFile) or as the default; set each to itself so that every save writes its value.
+        For Each Setting As Configuration.SettingsPropertyValue In My.Settings.PropertyValues
+            Setting.PropertyValue = Setting.PropertyValue
+        Next
+
         ' Show the options
         For Each Interval As Integer In AlertIntervals
             OrangeAlertComboBox.Items.Add(Interval)

@@ -16,7 +16,15 @@ Friend Module FormHelpers
         For Each Open As Form In Application.OpenForms.Cast(Of Form)().ToList()
             Open.Dispose()
         Next
-        Settings.Reset()
+        ' A new user: Mono keeps the settings in <local data>/<company>/<test host>_<evidence>/user.config
+        Dim LocalData As New IO.DirectoryInfo(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData))
+        LocalData.Create()
+        For Each Company As IO.DirectoryInfo In LocalData.GetDirectories()
+            For Each Saved As IO.DirectoryInfo In Company.GetDirectories("ClassAlert.Tests_*")
+                IO.File.Delete(IO.Path.Combine(Saved.FullName, "user.config"))
+            Next
+        Next
+        Settings.Reload()
         Settings.ClassDetails = Details
         Settings.TotalClasses = Total
         StartupComplete = False

@@ -40,7 +40,10 @@ Public Class MainScreenTests
 
             Assert.Equal(3, TotalClasses)
             Assert.Equal("Chemistry|Tue|10:15", Listed(Window)(2))
+            ' Kept as saved, the options that were never changed with them
+            Settings.Reload()
             Assert.Equal(3, Settings.TotalClasses)
+            Assert.Equal("Default", Settings.SoundFile)
             Assert.EndsWith(Chr(13) & StoredClass("Chemistry", "7 2 7 7 7 7 7", "10:15"), Settings.ClassDetails)
         End Using
     End Sub
