@@ -7,6 +7,7 @@ Public Class About
         ' and it shows through the labels and icon with transparent backgrounds.
         Dim brush As New Drawing2D.LinearGradientBrush(New Drawing.Point(Me.ClientSize.Width, 0), New Drawing.Point(0, Me.ClientSize.Height), Color.CadetBlue, Color.White)
         e.Graphics.FillRectangle(brush, Me.ClientRectangle)
+        brush.Dispose()
     End Sub
 
 

@@ -21,6 +21,7 @@ Public Class EditClass
                 Color.White)
 
         e.Graphics.FillRectangle(br, Me.ClientRectangle)
+        br.Dispose()
 
     End Sub
 

@@ -16,6 +16,7 @@ Public Class PopupAlert
                 ' Vertical gradient, white at the top to the alert colour at the bottom.
                 Dim gradientBrush As LinearGradientBrush = New LinearGradientBrush(New Point((Me.ClientSize.Width / 2), 0), New Point((Me.ClientSize.Width / 2), Me.ClientSize.Height), Color.White, Color.Red)
                 e.Graphics.FillRectangle(gradientBrush, Me.ClientRectangle)
+                gradientBrush.Dispose()
 
                 Exit Select
 
@@ -23,6 +24,7 @@ Public Class PopupAlert
                 MyBase.OnPaint(e)
                 Dim gradientBrush As LinearGradientBrush = New LinearGradientBrush(New Point((Me.ClientSize.Width / 2), 0), New Point((Me.ClientSize.Width / 2), Me.ClientSize.Height), Color.White, Color.Orange)
                 e.Graphics.FillRectangle(gradientBrush, Me.ClientRectangle)
+                gradientBrush.Dispose()
 
                 Exit Select
 
@@ -30,6 +32,7 @@ Public Class PopupAlert
                 MyBase.OnPaint(e)
                 Dim gradientBrush As LinearGradientBrush = New LinearGradientBrush(New Point((Me.ClientSize.Width / 2), 0), New Point((Me.ClientSize.Width / 2), Me.ClientSize.Height), Color.White, Color.Yellow)
                 e.Graphics.FillRectangle(gradientBrush, Me.ClientRectangle)
+                gradientBrush.Dispose()
 
                 Exit Select
 

@@ -16,6 +16,7 @@ Public Class UpdateCheck
         ' solid BackColor on every repaint.
         Dim GradientBrush As New LinearGradientBrush(New Point(Me.ClientSize.Width, 0), New Point(0, Me.ClientSize.Height), Color.CadetBlue, Color.White)
         e.Graphics.FillRectangle(GradientBrush, Me.ClientRectangle)
+        GradientBrush.Dispose()
     End Sub
 
     ''' <summary>
@@ -72,6 +73,10 @@ Public Class UpdateCheck
             UpdateInformation.Text = "Class Alert failed to check for an update."
             OKButton.Enabled = True
             Exit Sub
+        Finally
+            '' Close the datastream and the web client on every path, a failed read included.
+            If UpdateDataStream IsNot Nothing Then UpdateDataStream.Close()
+            WClient.Dispose()
         End Try
 
         '' If the version of the program doesn't match, then there is an update.

@@ -59,11 +59,13 @@ Public Class EditClassTests
     End Sub
 
     <Theory>
-    <InlineData("", True)>
-    <InlineData("5x", True)>
-    <InlineData("05", False)>
-    Public Sub RefusesAMissingOrWrongMinuteOrNoDay(ByVal Minute As String, ByVal AnyDay As Boolean)
+    <InlineData("03", "", True)>
+    <InlineData("03", "5x", True)>
+    <InlineData("15", "05", True)>
+    <InlineData("03", "05", False)>
+    Public Sub RefusesAMissingOrWrongHourOrMinuteOrNoDay(ByVal Hour As String, ByVal Minute As String, ByVal AnyDay As Boolean)
         Using Window As EditClass = OpenClass()
+            Window.HourTextBox.Text = Hour
             Window.MinuteTextBox.Text = Minute
             Window.MondayCheckBox.Checked = AnyDay
             Window.WednesdayCheckBox.Checked = AnyDay
@@ -74,7 +76,7 @@ Public Class EditClassTests
             Assert.Equal(TimeValue("15:05"), ClassTime(0))
             Assert.Equal(1, ClassDayMon(0))
             Assert.Equal("", Settings.ClassDetails)
-            Dim ErrorBox As Control = If(AnyDay, DirectCast(Window.MinuteTextBox, Control), Window.WednesdayCheckBox)
+            Dim ErrorBox As Control = If(Not AnyDay, Window.WednesdayCheckBox, If(Hour = "03", DirectCast(Window.MinuteTextBox, Control), Window.HourTextBox))
             Assert.NotEqual("", Window.EditClassEntryError.GetError(ErrorBox))
         End Using
     End Sub
