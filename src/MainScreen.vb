@@ -7,6 +7,7 @@ Public Class MainScreen
         ' The gradient runs from CadetBlue at the top right to white at the bottom left.
         Dim br As New Drawing2D.LinearGradientBrush(New Point(Me.ClientSize.Width, 0), New Point(0, Me.ClientSize.Height), Color.CadetBlue, Color.White)
         e.Graphics.FillRectangle(br, Me.ClientRectangle)
+        br.Dispose()
     End Sub
 
     Private Sub MainScreen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
