@@ -18,23 +18,17 @@ Public Class PopupAlert
                 e.Graphics.FillRectangle(gradientBrush, Me.ClientRectangle)
                 gradientBrush.Dispose()
 
-                Exit Select
-
             Case 2
                 MyBase.OnPaint(e)
                 Dim gradientBrush As LinearGradientBrush = New LinearGradientBrush(New Point((Me.ClientSize.Width / 2), 0), New Point((Me.ClientSize.Width / 2), Me.ClientSize.Height), Color.White, Color.Orange)
                 e.Graphics.FillRectangle(gradientBrush, Me.ClientRectangle)
                 gradientBrush.Dispose()
 
-                Exit Select
-
             Case 3
                 MyBase.OnPaint(e)
                 Dim gradientBrush As LinearGradientBrush = New LinearGradientBrush(New Point((Me.ClientSize.Width / 2), 0), New Point((Me.ClientSize.Width / 2), Me.ClientSize.Height), Color.White, Color.Yellow)
                 e.Graphics.FillRectangle(gradientBrush, Me.ClientRectangle)
                 gradientBrush.Dispose()
-
-                Exit Select
 
         End Select
 
@@ -110,7 +104,7 @@ Public Class PopupAlert
 
             Case 1
                 Select Case Location.Y
-                    Case (0)
+                    Case 0
                         OpenTimer.Stop()
 
                         DisplayTimer.Enabled = True
@@ -159,7 +153,7 @@ Public Class PopupAlert
 
             Case 1
                 Select Case Location.Y
-                    Case (-155)
+                    Case -155
                         Me.Close()
                     Case Else
                         Location = New Point((My.Computer.Screen.WorkingArea.Width / 2) - 144, Location.Y - 1)
