@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Net
-Imports System.Net.WebRequestMethods
 Imports System.Drawing.Drawing2D
 Public Class UpdateCheck
 
